@@ -6,6 +6,9 @@ Public Class Form1
         c1dockingtab_sub.TabPages.Add(c1dockingtab_sub_page2)
         c1dockingtab_sub_page2.Controls.Add(c1flexgrid1)
 
+        ' Back to its designed place on Page2.
+        c1flexgrid1.Location = New Point(28, 24)
+
     End Sub
 
     Private Sub C1Button2_Click(sender As Object, e As EventArgs) Handles C1Button2.Click

@@ -31,4 +31,16 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PutGridInTab2BringsItBackInSight()
+        Using form = Shown()
+            form.C1Button2.PerformClick()
+            form.C1Button1.PerformClick()
+
+            Assert.Same(form.c1dockingtab_sub_page2, form.C1FlexGrid1.Parent)
+            Assert.True(form.c1dockingtab_sub.TabPages.Contains(form.c1dockingtab_sub_page2))
+            Assert.True(form.c1dockingtab_sub_page2.ClientRectangle.Contains(form.C1FlexGrid1.Bounds))
+        End Using
+    End Sub
+
 End Class
